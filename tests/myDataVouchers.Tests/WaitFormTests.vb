@@ -7,8 +7,12 @@ Imports myDataVouchersPrevious
 Public Class WaitFormTests
     Private Shared ReadOnly LogFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "myDataVouchersPrevious.log")
 
-    Public Sub New()
+    Shared Sub New()
+        'An error in the form fails the test instead of waiting in an error dialog.
         Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+    End Sub
+
+    Public Sub New()
         Sql("north", "DELETE FROM Invoices; DELETE FROM SCHOOLS;" &
             "INSERT INTO SCHOOLS VALUES (1, 'Σχολή Α'), (2, 'Σχολή Β');" &
             "INSERT INTO Invoices (InvoiceID, SCHOOL_ID, InvoiceDate, Series, InvoiceNo, totalGrossAmount, Mark, MyDataSent) VALUES " &
@@ -134,6 +138,8 @@ Public Class WaitFormTests
                 closer.Start()
                 form.btnOK.PerformClick()
                 closer.Dispose()
+                'Searched again: the rows are read anew, with the ticks as stored.
+                Assert.Null(form.DsAADE_Invoices1.GetChanges())
                 Assert.Equal({True, False, False, True}, Rows(form, "MyDataSent"))
             End Sub)
 
