@@ -56,11 +56,15 @@ Public Class WaitFormTests
         Return form.DsAADE_Invoices1.Invoices.Rows.Cast(Of DataRow)().Select(Function(r) r(column)).ToArray()
     End Function
 
+    Private Shared Function ItemTexts(combo As ComboBox) As String()
+        Return combo.Items.Cast(Of Object)().Select(Function(i) combo.GetItemText(i)).ToArray()
+    End Function
+
     <Fact>
     Public Sub StartListsTheBranches()
         Run(Sub(form)
                 Assert.True(form.Visible)
-                Assert.Equal({"Βόρειο Παράρτημα", "Νότιο Παράρτημα"}, form.cmbBranches.Items.Cast(Of Object)().Select(Function(i) form.cmbBranches.GetItemText(i)))
+                Assert.Equal({"Βόρειο Παράρτημα", "Νότιο Παράρτημα"}, ItemTexts(form.cmbBranches))
                 Assert.Equal("north.mdb", form.cmbBranches.SelectedValue)
             End Sub)
     End Sub
@@ -69,10 +73,10 @@ Public Class WaitFormTests
     Public Sub ChoosingABranchListsItsSchoolsWithNoneChosen()
         Run(Sub(form)
                 form.cmbBranches.SelectedIndex = 1
-                Assert.Equal({"Σχολή Νότου"}, form.cmbSchoolID.Items.Cast(Of Object)().Select(Function(i) form.cmbSchoolID.GetItemText(i)))
+                Assert.Equal({"Σχολή Νότου"}, ItemTexts(form.cmbSchoolID))
                 Assert.Equal(-1, form.cmbSchoolID.SelectedIndex)
                 form.cmbBranches.SelectedIndex = 0
-                Assert.Equal({"Σχολή Α", "Σχολή Β"}, form.cmbSchoolID.Items.Cast(Of Object)().Select(Function(i) form.cmbSchoolID.GetItemText(i)))
+                Assert.Equal({"Σχολή Α", "Σχολή Β"}, ItemTexts(form.cmbSchoolID))
                 Assert.Equal(-1, form.cmbSchoolID.SelectedIndex)
             End Sub)
     End Sub
