@@ -86,5 +86,7 @@ Public Class WaitForm
 
     Private Sub btnClearSchools_Click(sender As Object, e As EventArgs) Handles btnClearSchools.Click
         cmbSchoolID.SelectedIndex = -1
+        ' Under Mono the first -1 moves a later school back to the first one; the second leaves none chosen.
+        cmbSchoolID.SelectedIndex = -1
     End Sub
 End Class

@@ -96,7 +96,7 @@ Public Class WaitFormTests
     <Fact>
     Public Sub ClearingTheSchoolSearchesAllSchools()
         Run(Sub(form)
-                form.cmbSchoolID.SelectedIndex = 0
+                form.cmbSchoolID.SelectedIndex = 1
                 form.btnClearSchools.PerformClick()
                 Assert.Equal(-1, form.cmbSchoolID.SelectedIndex)
                 form.btnSearch.PerformClick()
