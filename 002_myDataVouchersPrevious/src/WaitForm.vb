@@ -77,9 +77,10 @@ Public Class WaitForm
             Dim Subdomain As String
             Subdomain = CType(cmbBranches.SelectedValue, String)
             Subdomain = Subdomain.Split("."c)(0)
-            IService = New InvoiceService(Subdomain, String.Empty, String.Empty)
+            ' A service of its own: IService stays on the branch whose invoices are listed, for OK.
+            Dim Service As New InvoiceService(Subdomain, String.Empty, String.Empty)
             DsSchools1.Clear()
-            DsSchools1.Merge(IService.FetchSchools(Subdomain))
+            DsSchools1.Merge(Service.FetchSchools(Subdomain))
             cmbSchoolID.SelectedIndex = -1
         End If
     End Sub

@@ -60,6 +60,20 @@ Public Class WaitFormTests
         Return combo.Items.Cast(Of Object)().Select(Function(i) combo.GetItemText(i)).ToArray()
     End Function
 
+    'Clicks OK, closes the message that it shows and returns that message.
+    Private Shared Function ClickOK(form As WaitForm) As Form
+        Dim message As Form = Nothing
+        Dim closer As New Timer() With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                                    If message IsNot Nothing Then closer.Stop() : message.Close()
+                                End Sub
+        closer.Start()
+        form.btnOK.PerformClick()
+        closer.Dispose()
+        Return message
+    End Function
+
     <Fact>
     Public Sub StartListsTheBranches()
         Run(Sub(form)
@@ -134,14 +148,7 @@ Public Class WaitFormTests
                 form.btnSearch.PerformClick()
                 form.radioBtnCheckAll.Checked = True
                 form.DsAADE_Invoices1.Invoices.FindByInvoiceID(2)("MyDataSent") = False
-                Dim closer As New Timer() With {.Interval = 200}
-                AddHandler closer.Tick, Sub()
-                                            message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
-                                            If message IsNot Nothing Then closer.Stop() : message.Close()
-                                        End Sub
-                closer.Start()
-                form.btnOK.PerformClick()
-                closer.Dispose()
+                message = ClickOK(form)
                 'Searched again: the rows are read anew, with the ticks as stored.
                 Assert.Null(form.DsAADE_Invoices1.GetChanges())
                 Assert.Equal({True, False, False, True}, Rows(form, "MyDataSent"))
@@ -155,6 +162,18 @@ Public Class WaitFormTests
         'Invoice 4 is ticked but its amount is negative.
         Assert.EndsWith(" Invoices Updated : 1", log(1))
         Assert.Matches("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d -+$", log(2))
+    End Sub
+
+    <Fact>
+    Public Sub OkStoresTheTicksInTheListedBranchAfterAnotherBranchIsChosen()
+        Run(Sub(form)
+                form.btnSearch.PerformClick()
+                form.radioBtnCheckAll.Checked = True
+                form.cmbBranches.SelectedIndex = 1
+                ClickOK(form)
+            End Sub)
+
+        Assert.Equal("1,2,4", String.Join(",", Sql("north", "SELECT GROUP_CONCAT(InvoiceID ORDER BY InvoiceID) FROM Invoices WHERE MyDataSent = 1")))
     End Sub
 
     <Fact>
