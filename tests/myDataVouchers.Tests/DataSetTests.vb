@@ -48,6 +48,12 @@ Public Class DataSetTests
         Assert.Equal(0, clone.Count)
         Dim row As Invoices.InvoicesRow = AddInvoice(clone, "2")
         Assert.Same(row, clone.FindByInvoiceID(CInt(row("InvoiceID"))))
+        'A copy of the whole set, and a clone of the lines table, hold their own typed tables and columns.
+        Dim copy As Invoices = CType(ds.Copy(), Invoices)
+        Assert.Same(copy, copy.Invoices.DataSet)
+        Assert.Equal(1, copy.Invoices.Count)
+        Dim details As Invoices.InvoiceDetailsDataTable = CType(ds.InvoiceDetails.Clone(), Invoices.InvoiceDetailsDataTable)
+        Assert.Same(details, details.InvoiceDetailIDColumn.Table)
     End Sub
 
     <Fact>
