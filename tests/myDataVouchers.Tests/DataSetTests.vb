@@ -1,6 +1,4 @@
-Imports Invoices = myDataVouchers.dsAADE_Invoices
-
-'Jobs L1 to L5: the typed DataSet of 001_myDataVouchers.
+'The typed DataSet of 001_myDataVouchers.
 Public Class DataSetTests
     Private Shared Function AddInvoice(table As Invoices.InvoicesDataTable, invoiceNo As String) As Invoices.InvoicesRow
         Return table.AddInvoicesRow(False, New Date(2026, 12, 1), "", "Customer", 1, "", 10.0, 8.0, 2.0, 0.0, "EUR", "", "", "", invoiceNo, "", "", 0, "", Nothing, "", Nothing, Nothing, "", "11.1", False, False, "A", False)

@@ -1,9 +1,6 @@
-Imports MySqlConnector
-Imports myDataVouchersPrevious
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-'Jobs P1 to P7: WaitForm as the start opens it, on rows that each test puts in the branch databases north and south.
+'WaitForm as the start opens it, on rows that each test puts in the branch databases north and south.
 Public Class WaitFormTests
     Private Shared ReadOnly LogFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "myDataVouchersPrevious.log")
 
