@@ -18,7 +18,7 @@ Public Class WaitForm
             ' Counts only ticked rows with a non-negative gross amount, so it can be lower than
             ' the number of rows written above.
             LogService.WriteLog(String.Format("Invoices Updated : {0}", DsAADE_Invoices1.Invoices.Select("MyDataSent=1 AND totalGrossAmount>=0").Length))
-            LogService.WriteLog(String.Format("-----------------------------------------------------------"))
+            LogService.WriteLog("-----------------------------------------------------------")
         End If
         MessageBox.Show(String.Format("Ενημερώθηκαν {0} παραστατικά προς αποστολή", DsAADE_Invoices1.Invoices.Select("MyDataSent=1 AND totalGrossAmount>=0").Length))
         Search()
